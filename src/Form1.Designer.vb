@@ -23,7 +23,7 @@ Partial Class Form1
         Btn_StopServer = New Button With {.Text = "Stop"}
         lblStatus = New Label With {.Text = "Stopped"}
         Lbl_ConnectionCount = New Label With {.Text = "Connections: 0"}
-        Txt_Log = New TextBox With {.Multiline = True, .Size = New Drawing.Size(480, 250)}
+        Txt_Log = New TextBox With {.Multiline = True, .Width = 480, .Height = 250}
         Btn_ClearLog = New Button With {.Text = "Clear log"}
         FolderBrowserDialog1 = New FolderBrowserDialog
         ClientSize = New Drawing.Size(500, 380)
