@@ -5,11 +5,7 @@ Partial Class Form1
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
+        MyBase.Dispose(disposing)
     End Sub
 
     Private Sub InitializeComponent()
